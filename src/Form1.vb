@@ -65,11 +65,7 @@ Partial Public Class Form1
     Dim TTS_SecondValue As Integer = 0  'TTS = Time Until Shoot
 
 
-    ''' <summary>
-    ''' This handler is wired to TextChanged, so it recalculates on every text change, not only on a
-    ''' new selection.
-    ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' With no item selected, SelectedItem is Nothing, which compares equal to "" here, so the
         ' typed Text is used instead. The same pattern repeats in the handlers below.
         If ComboBox1.SelectedItem = "" Then
