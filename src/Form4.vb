@@ -39,6 +39,7 @@ Public Class Form4
         ' Without this, S/N/R/P/M go to the focused button and Form4_KeyDown never sees them.
         Me.KeyPreview = True
         Cancel_Button.Size = New Size(0, 0)
+        Me.CancelButton = Cancel_Button
         Start_Timer.FlatStyle = FlatStyle.Flat
         Return_to_Menu.FlatStyle = FlatStyle.Flat
         Start_Makeup.FlatStyle = FlatStyle.Flat

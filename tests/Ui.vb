@@ -80,6 +80,19 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Pumps until the condition holds and gives each value the watched expression took, in order,
+    ''' repeats left out.
+    ''' </summary>
+    Public Function Watch(Of T)(ByVal Value As Func(Of T), ByVal Condition As Func(Of Boolean), ByVal Seconds As Integer) As List(Of T)
+        Dim Seen As New List(Of T) From {Value()}
+        WaitFor(Function()
+                    If Not Value().Equals(Seen.Last()) Then Seen.Add(Value())
+                    Return Condition()
+                End Function, Seconds)
+        Return Seen
+    End Function
+
+    ''' <summary>
     ''' Answers every message box that opens from now on with the given result and records its
     ''' text in Answered.
     ''' </summary>
