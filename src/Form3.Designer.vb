@@ -39,7 +39,7 @@ Partial Class Form3
         'Countdown_Display
         '
         Me.Countdown_Display.BackColor = System.Drawing.Color.Transparent
-        Me.Countdown_Display.Font = New System.Drawing.Font("Archery Timer", 200.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Countdown_Display.Font = New System.Drawing.Font("Archery Timer", 150.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Countdown_Display.Location = New System.Drawing.Point(8, 119)
         Me.Countdown_Display.Name = "Countdown_Display"
         Me.Countdown_Display.Size = New System.Drawing.Size(1000, 400)

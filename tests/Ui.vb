@@ -40,14 +40,14 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>Runs a test body on the UI thread with every form of the last test closed.</summary>
+    ''' <summary>Runs a test body on the UI thread with every form of the last test gone.</summary>
     Public Sub Run(ByVal Body As Action)
         Dim Failure As Exception = Nothing
         Dim Done As New ManualResetEventSlim()
         Work.Add(Sub()
                      Try
-                         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-                             F.Close()
+                         For Each Field In Forms.GetType().GetFields()
+                             If TypeOf Field.GetValue(Forms) Is Form Then CType(Field.GetValue(Forms), Form).Dispose()
                          Next
                          Answered.Clear()
                          Body()
@@ -110,6 +110,21 @@ Friend Module Ui
         End If
         Answer_Timer.Tag = Result
         Answer_Timer.Enabled = True
+    End Sub
+
+    ''' <summary>Runs the action once, after the given milliseconds, from the message loop.</summary>
+    Public Sub Later(ByVal Milliseconds As Integer, ByVal Action As Action)
+        Dim T As New Windows.Forms.Timer With {.Interval = Milliseconds}
+        AddHandler T.Tick, Sub()
+                               T.Dispose()
+                               Action()
+                           End Sub
+        T.Start()
+    End Sub
+
+    ''' <summary>Presses a key on a form, as its KeyDown sees it.</summary>
+    Public Sub Press(ByVal Target As Form, ByVal Key As Keys)
+        Invoke(Target, "OnKeyDown", New KeyEventArgs(Key))
     End Sub
 
     ''' <summary>Calls a private member of a form, as its own event would.</summary>
