@@ -31,13 +31,12 @@ Public Class MakeupEndTests
                                Forms.Makeup_Startup.OnlineRadioButton2.Checked = True
                                Press(Forms.Makeup_Startup, Keys.S)
                            End Sub)
+                Dim Blasts = Listen(F)
                 Press(F, Keys.M)
                 WaitFor(Function() Forms.Form2.Makeup_Timer.Enabled, 5)
                 Dim M = Forms.Form2
-                Dim Beeps As New List(Of Integer) From {0}
                 Dim Times As New List(Of String)
                 Dim Colours = Watch(Function()
-                                        If Beeps.Last() <> Number_of_Beeps Then Beeps.Add(Number_of_Beeps)
                                         If Times.Count = 0 OrElse Times.Last() <> M.Makeup_Time_Display.Text Then Times.Add(M.Makeup_Time_Display.Text)
                                         Return M.BackColor
                                     End Function, Function() Forms.Makeup_Startup.Visible, 20)
@@ -45,7 +44,7 @@ Public Class MakeupEndTests
                 Assert.Equal({"0:05", "0:04", "0:03", "0:02", "0:01", "0:04", "0:03", "0:02", "0:01", "0:00"}, Times)
                 Assert.Equal(1.0, Forms.Makeup_Startup.Opacity)
                 WaitFor(Function() Number_of_Beeps = 0, 5)
-                Assert.Equal({2, 1, 3}, ShootingTimerTests.Blasts(Beeps))
+                Assert.Equal({2, 1, 3, 0}, Blasts)
                 Press(Forms.Makeup_Startup, Keys.X)
                 Assert.True(F.Visible)
                 Assert.True(F.Start_Timer.Enabled)
@@ -55,7 +54,6 @@ Public Class MakeupEndTests
     <Fact>
     Public Sub Exit_Returns_To_The_Timer_Screen_At_The_Same_End()
         Run(Sub()
-                Practice_Ends_Left = 0
                 Dim F = ShootingTimerTests.Open(Sub(Menu)
                                                     Menu.ComboBox_Practice_YN.Text = "NO"
                                                     Menu.ComboBox_Starting_End.Text = "3"

@@ -17,11 +17,6 @@ Public Class ShootingTimerTests
         Return Regex.Replace(F.Line_End_Label.Text, "\s+", " ")
     End Function
 
-    ''' <summary>Each rise of Number_of_Beeps is one call of Buzzer.</summary>
-    Friend Shared Function Blasts(ByVal Counts As List(Of Integer)) As List(Of Integer)
-        Return Counts.Where(Function(N, I) I > 0 AndAlso N > Counts(I - 1)).ToList()
-    End Function
-
     <Fact>
     Public Sub Open_Shows_The_Red_Timer_Screen_With_The_First_Line_And_End()
         Run(Sub()
@@ -40,17 +35,16 @@ Public Class ShootingTimerTests
                 OnlineTime = 2
                 TimePerEnd = 3
                 TimeWarning = 2
-                Dim Beeps As New List(Of Integer) From {0}
+                Dim Blasts = Listen(F)
                 Dim Lines As New List(Of String)
                 F.Start_Timer.PerformClick()
                 Assert.Equal(BuzzerVolume Or (BuzzerVolume << 16), Volume())
                 Dim Colours = Watch(Function()
-                                        If Beeps.Count = 0 OrElse Beeps.Last() <> Number_of_Beeps Then Beeps.Add(Number_of_Beeps)
                                         If Lines.Count = 0 OrElse Lines.Last() <> Label(F) Then Lines.Add(Label(F))
                                         Return F.BackColor
                                     End Function, Function() F.Start_Timer.Visible AndAlso Number_of_Beeps = 0, 30)
                 Assert.Equal({Red, Green, Yellow, Red, Green, Yellow, Red}, Colours)
-                Assert.Equal({2, 1, 2, 1, 3}, Blasts(Beeps))
+                Assert.Equal({2, 1, 2, 1, 3, 0}, Blasts)
                 Assert.Equal({"LINE- A PRACTICE- 1", "LINE- B PRACTICE- 1", "LINE- A PRACTICE- 2"}, Lines)
                 WaitFor(Function() F.Shooting_Time_Display.Text = "A", 10)
             End Sub)
@@ -158,8 +152,6 @@ Public Class ShootingTimerTests
     <Fact>
     Public Sub Exit_Before_The_Last_End_Asks_Whether_To_Keep_The_End()
         Run(Sub()
-                ' As in a new session: no practice end is left over from an earlier timer.
-                Practice_Ends_Left = 0
                 Dim F = Open(Sub(M)
                                  M.ComboBox_Practice_YN.Text = "NO"
                                  M.ComboBox_Starting_End.Text = "3"

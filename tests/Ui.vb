@@ -50,6 +50,10 @@ Friend Module Ui
                              If TypeOf Field.GetValue(Forms) Is Form Then CType(Field.GetValue(Forms), Form).Dispose()
                          Next
                          Answered.Clear()
+                         ' Counts that a new session of the program starts with.
+                         Practice_Ends_Left = 0
+                         Duration_Restart_Flag = False
+                         Number_of_Beeps = 0
                          Body()
                      Catch Ex As Exception
                          Failure = Ex
@@ -111,6 +115,22 @@ Friend Module Ui
         Answer_Timer.Tag = Result
         Answer_Timer.Enabled = True
     End Sub
+
+    ''' <summary>
+    ''' Counts the blasts that the timer screen's Beep_Timer plays, in groups: a group ends when no
+    ''' blast is left, so each Buzzer call makes one group. The last group is the one still open.
+    ''' </summary>
+    Public Function Listen(ByVal Screen As Low_Res_Timer11.Form4) As List(Of Integer)
+        Dim Groups As New List(Of Integer) From {0}
+        AddHandler Screen.Beep_Timer.Tick, Sub()
+                                               ' The tick that plays a blast leaves its interval at one second.
+                                               If Screen.Beep_Timer.Interval = 1000 Then
+                                                   Groups(Groups.Count - 1) += 1
+                                                   If Number_of_Beeps = 0 Then Groups.Add(0)
+                                               End If
+                                           End Sub
+        Return Groups
+    End Function
 
     ''' <summary>Runs the action once, after the given milliseconds, from the message loop.</summary>
     Public Sub Later(ByVal Milliseconds As Integer, ByVal Action As Action)
