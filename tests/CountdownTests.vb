@@ -1,18 +1,12 @@
 ''' <summary>The starting-time countdown (Form3): issue "Starting-time countdown".</summary>
 Public Class CountdownTests
 
-    Private Shared Function Menu() As Low_Res_Timer11.Form1
-        Forms.Form1.Show()
-        Pump(200)
-        Return Forms.Form1
-    End Function
-
     <Fact>
     Public Sub Countdown_Shows_The_Time_Left_And_The_Ticked_Greetings_In_Turn()
         Run(Sub()
                 Settings.Greeting1 = "WELCOME"
                 Settings.Greeting3 = "GOOD LUCK"
-                Dim F = Menu()
+                Dim F = SetupMenuTests.Menu()
                 F.ComboBox1.Items.Add("11:59 PM")
                 F.ComboBox1.SelectedItem = "11:59 PM"
                 F.CheckedListBox1.SetItemChecked(0, True)
@@ -33,7 +27,7 @@ Public Class CountdownTests
     Public Sub No_Greeting_Shows_With_None_Ticked_Or_Greetings_Off()
         Run(Sub()
                 Settings.Greeting1 = "WELCOME"
-                Dim F = Menu()
+                Dim F = SetupMenuTests.Menu()
                 Time_Till_Shoot_Begins = 600
                 F.ShowGreetingYesNoComboBox.Text = "YES"
                 F.Start_Shoot_Countdown.PerformClick()
@@ -51,7 +45,7 @@ Public Class CountdownTests
     <Fact>
     Public Sub At_Zero_The_Timer_Screen_Opens_And_Starts_Its_First_Line()
         Run(Sub()
-                Dim F = Menu()
+                Dim F = SetupMenuTests.Menu()
                 Time_Till_Shoot_Begins = 2
                 Dim Blasts = Listen(Forms.Form4)
                 F.Start_Shoot_Countdown.PerformClick()
@@ -70,7 +64,7 @@ Public Class CountdownTests
     <Fact>
     Public Sub Closing_The_Countdown_Stops_It()
         Run(Sub()
-                Dim F = Menu()
+                Dim F = SetupMenuTests.Menu()
                 Time_Till_Shoot_Begins = 1
                 F.Start_Shoot_Countdown.PerformClick()
                 Forms.Form3.Close()

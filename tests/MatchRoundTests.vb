@@ -2,10 +2,9 @@
 Public Class MatchRoundTests
 
     Private Shared Function Open(ByVal Arrows As String) As Low_Res_Timer11.Match_Round
-        Forms.Form1.Show()
-        Pump(200)
-        Forms.Form1.ComboBox_Arrows.Text = Arrows
-        Forms.Form1.MatchRoundButton.PerformClick()
+        Dim Menu = SetupMenuTests.Menu()
+        Menu.ComboBox_Arrows.Text = Arrows
+        Menu.MatchRoundButton.PerformClick()
         Pump(200)
         Return Forms.Match_Round
     End Function

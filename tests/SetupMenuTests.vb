@@ -1,7 +1,7 @@
 ''' <summary>The setup menu (Form1): issue "Build and start the program; the setup menu works".</summary>
 Public Class SetupMenuTests
 
-    Private Shared Function Menu() As Low_Res_Timer11.Form1
+    Friend Shared Function Menu() As Low_Res_Timer11.Form1
         Forms.Form1.Show()
         Pump(200)
         Return Forms.Form1

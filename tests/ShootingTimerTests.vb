@@ -5,10 +5,9 @@ Public Class ShootingTimerTests
 
     ''' <summary>Opens the timer screen from the setup menu after the given setup.</summary>
     Friend Shared Function Open(Optional ByVal Setup As Action(Of Low_Res_Timer11.Form1) = Nothing) As Low_Res_Timer11.Form4
-        Forms.Form1.Show()
-        Pump(200)
-        If Setup IsNot Nothing Then Setup(Forms.Form1)
-        Forms.Form1.SETUP.PerformClick()
+        Dim Menu = SetupMenuTests.Menu()
+        If Setup IsNot Nothing Then Setup(Menu)
+        Menu.SETUP.PerformClick()
         Pump(200)
         Return Forms.Form4
     End Function
