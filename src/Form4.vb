@@ -59,6 +59,7 @@ Public Class Form4
         Duration_First_End_Flag = True
         Duration_Time_Average = 0
         Duration_Time_Average_EndCount = 0
+        Duration_Time_Average_Cumulative = 0
 
         ' Each entry maps a key built as
         ' Alternate_Ends_Flag-Is_Current_End_Odd-Is_End_Oddx2-AB12-AorBAlwaysUpFirst to the group

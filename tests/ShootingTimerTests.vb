@@ -145,6 +145,21 @@ Public Class ShootingTimerTests
                 Next
                 F.Start_Timer.PerformClick()
                 Assert.Equal("PREVIOUS END TIME: 04:20 / AVERAGE END TIME: 03:50", F.Duration_Label.Text)
+
+                ' Opened again after EXIT (keep the end), the timer averages its own ends only.
+                WaitFor(Function() F.Button1.Enabled, 5)
+                F.Button1.PerformClick()
+                WaitFor(Function() F.Start_Timer.Visible, 5)
+                Answer(DialogResult.Yes)
+                F.Return_to_Menu.PerformClick()
+                F = Open()
+                F.Start_Timer.PerformClick()
+                WaitFor(Function() F.Button1.Enabled, 5)
+                F.Button1.PerformClick()
+                WaitFor(Function() F.Start_Timer.Visible, 5)
+                Duration_Start = DateAndTime.Timer - 100
+                F.Start_Timer.PerformClick()
+                Assert.Equal("PREVIOUS END TIME: 01:40 / AVERAGE END TIME: 01:40", F.Duration_Label.Text)
             End Sub)
     End Sub
 
