@@ -136,29 +136,25 @@ Public Class ShootingTimerTests
                                  M.ComboBox_Practice_YN.Text = "NO"
                                  M.ComboBox_Single_Line.Text = "YES"
                              End Sub)
-                For Each Seconds In {200, 260}
-                    F.Start_Timer.PerformClick()
-                    WaitFor(Function() F.Button1.Enabled, 5)
-                    F.Button1.PerformClick()
-                    WaitFor(Function() F.Start_Timer.Visible, 5)
-                    Duration_Start = DateAndTime.Timer - Seconds
-                Next
-                F.Start_Timer.PerformClick()
+                ' Starts an end, ends it, and dates the next end's start the given seconds back.
+                Dim Shoot_End = Sub(Seconds As Integer)
+                                    F.Start_Timer.PerformClick()
+                                    WaitFor(Function() F.Button1.Enabled, 5)
+                                    F.Button1.PerformClick()
+                                    WaitFor(Function() F.Start_Timer.Visible, 5)
+                                    Duration_Start = DateAndTime.Timer - Seconds
+                                End Sub
+                Shoot_End(200)
+                Shoot_End(260)
+                Shoot_End(0)
                 Assert.Equal("PREVIOUS END TIME: 04:20 / AVERAGE END TIME: 03:50", F.Duration_Label.Text)
 
                 ' Opened again after EXIT (keep the end), the timer averages its own ends only.
-                WaitFor(Function() F.Button1.Enabled, 5)
-                F.Button1.PerformClick()
-                WaitFor(Function() F.Start_Timer.Visible, 5)
                 Answer(DialogResult.Yes)
                 F.Return_to_Menu.PerformClick()
                 F = Open()
-                F.Start_Timer.PerformClick()
-                WaitFor(Function() F.Button1.Enabled, 5)
-                F.Button1.PerformClick()
-                WaitFor(Function() F.Start_Timer.Visible, 5)
-                Duration_Start = DateAndTime.Timer - 100
-                F.Start_Timer.PerformClick()
+                Shoot_End(100)
+                Shoot_End(0)
                 Assert.Equal("PREVIOUS END TIME: 01:40 / AVERAGE END TIME: 01:40", F.Duration_Label.Text)
             End Sub)
     End Sub
