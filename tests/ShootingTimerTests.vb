@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 ''' <summary>The timer screen (Form4): issue "Shooting timer".</summary>
 Public Class ShootingTimerTests
 

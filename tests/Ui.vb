@@ -1,6 +1,3 @@
-Imports System.Collections.Concurrent
-Imports System.Threading
-
 ''' <summary>
 ''' Runs each test on one UI thread (the program's default form instances belong to the thread
 ''' that makes them), pumps its messages while waiting, and answers the program's message boxes.
