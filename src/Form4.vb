@@ -329,6 +329,8 @@ Public Class Form4
         Me.BackColor = Red
 
         Current_Endx2 = 1 + Starting_Line
+        ' The session's first start buzzes even when it opens on a second line.
+        Restart_Flag = True
 
         Return_to_Menu.Enabled = True
         Start_Makeup.Enabled = True
@@ -385,8 +387,8 @@ Public Class Form4
         PauseFlagShooting = False
 
         ' A second line started from Line_Timer already got Buzzer(2) there. So it buzzes here
-        ' only for a new end or after a restart; otherwise Buzzer(2) would sound twice for one
-        ' line.
+        ' only for a new end, the session's first start or after a restart; otherwise Buzzer(2)
+        ' would sound twice for one line.
         If Restart_Flag Or Is_End_Oddx2 Then
             Call Buzzer(2)
             Restart_Flag = False

@@ -44,6 +44,15 @@ Public Class ShootingTimerTests
                 Assert.Equal({2, 1, 2, 1, 3, 0}, Blasts)
                 Assert.Equal({"LINE- A PRACTICE- 1", "LINE- B PRACTICE- 1", "LINE- A PRACTICE- 2"}, Lines)
                 WaitFor(Function() F.Shooting_Time_Display.Text = "A", 10)
+
+                ' Begun on the second line of an end, the first start blasts twice all the same.
+                F.Close()
+                F = Open(Sub(M) M.ComboBox_Starting_Line.Text = "2nd")
+                OnlineTime = 2
+                Blasts = Listen(F)
+                F.Start_Timer.PerformClick()
+                WaitFor(Function() Blasts.Count > 1, 10)
+                Assert.Equal(2, Blasts(0))
             End Sub)
     End Sub
 
