@@ -633,6 +633,11 @@ Partial Public Class Form1
             Greeting_Save = ComboBox_Save_Location.SelectedItem
         End If
 
+        ' With no place chosen there is nowhere to save.
+        If Greeting_Save = "" Then
+            Exit Sub
+        End If
+
         ' Removing the character at index 8 drops the space from the item text, e.g. "GREETING 1"
         ' becomes "GREETING1" to match the names below.
         Greeting_Save = Greeting_Save.Remove(8, 1)

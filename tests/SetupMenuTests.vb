@@ -100,6 +100,8 @@ Public Class SetupMenuTests
         Run(Sub()
                 Settings.Greeting2 = "WELCOME ARCHERS"
                 Dim F = Menu()
+                ' With no place chosen, SAVE NOW saves nothing.
+                F.Save_Greetings.PerformClick()
                 F.GREETING_2.Checked = True
                 Assert.Equal("WELCOME ARCHERS", F.Greeting_Textbox.Text)
                 Assert.Equal(1, F.ComboBox_Save_Location.SelectedIndex)
