@@ -82,10 +82,10 @@ Partial Public Class Form1
         ' seconds.
         Time_Till_Shoot_Begins = Time_of_Shoot_Seconds - DateAndTime.Timer
 
-        ' A past time only shows the message; the label below is still updated from the negative
-        ' value.
+        ' A past time shows the message and leaves no time to wait.
         If Time_Till_Shoot_Begins < 0 Then
             MsgBox("The time you select must be later than the present time of day")
+            Time_Till_Shoot_Begins = 0
         End If
 
         ' TimeSerial spreads the seconds into hours, minutes and seconds, e.g. 900 becomes
@@ -194,14 +194,14 @@ Partial Public Class Form1
             Starting_Line = 1
         End If
 
-        ' Starting on the 2nd line turns practice ends off. The combo itself is still enabled on
-        ' the next step.
+        ' Starting on the 2nd line turns practice ends off. The combo itself stays enabled on the
+        ' next step, unless the starting end or an early exit has locked it.
         If Starting_Line = 1 Then
             ComboBox_Practice_YN.Text = "NO"
             Practice_Ends_Flag = "NO"
         End If
 
-        ComboBox_Practice_YN.Enabled = True
+        ComboBox_Practice_YN.Enabled = (Starting_End = 1 And Early_Timer_Exit = False)
 
     End Sub
     Private Sub ComboBox_Arrows_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Arrows.SelectedIndexChanged
@@ -884,6 +884,9 @@ Partial Public Class Form1
         My.Settings.ABLineDesignatorsEN_Setting = ComboBox_AB12.Enabled
         My.Settings.FirstLine_Setting = FirstLine
         My.Settings.SecondLine_Setting = SecondLine
+
+        My.Settings.BeepFlag_Setting = Beep_Flag
+        My.Settings.BeepFlagEN_Setting = Combobox_Beeps.Enabled
 
         My.Settings.Save()
 

@@ -175,6 +175,7 @@ Public Class Form4
             SecondsLeftToShoot = 0
             Duration_Time_Average_Cumulative = 0
             Duration_Time_Average_EndCount = 0
+            Practice_Ends_Left = 0
             Early_Timer_Exit = False
             Starting_End = 1
             Form1.ComboBox_Starting_End.Text = "1"
