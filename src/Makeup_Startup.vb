@@ -44,10 +44,10 @@ Public Class Makeup_Startup
 
         ' Bounds are captured once at Load and Cursor_Clip_Routine reuses Shape1, so a moved
         ' dialog keeps the old rectangle.
-        Shape1.Location = New Point(Location)
-        Shape2.Location = New Point(Form2.Location)
-        Shape1.Size = New Size(Size)
-        Shape2.Size = New Size(Form2.Size)
+        Shape1.Location = Location
+        Shape2.Location = Form2.Location
+        Shape1.Size = Size
+        Shape2.Size = Form2.Size
 
         ' Shape3's Location is never set, so it spans from the screen origin at intX by intY;
         ' assigning it widens the clip that Shape1 set.
