@@ -1,8 +1,8 @@
 Public Class Makeup_Startup
 
-    Public Shape1 As Rectangle
-    Public Shape2 As Rectangle
-    Public Shape3 As Rectangle
+    Public Dialog_Bounds As Rectangle
+    Public Makeup_Screen_Bounds As Rectangle
+    Public Screen_Bounds As Rectangle
 
     Private Sub Makeup_Startup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.S Then
@@ -23,7 +23,7 @@ Public Class Makeup_Startup
         ElseIf e.KeyCode = Keys.X Then
             ' The cursor clip is system-wide and outlives this form, so it is widened before
             ' closing.
-            Cursor.Clip = Shape3
+            Cursor.Clip = Screen_Bounds
             Me.Close()
             Form4.Show()
             Form2.Close()
@@ -42,18 +42,18 @@ Public Class Makeup_Startup
         ArrowsRadioButton1.Checked = True
         OnlineRadioButton3.Checked = True
 
-        ' Bounds are captured once at Load and Cursor_Clip_Routine reuses Shape1, so a moved
-        ' dialog keeps the old rectangle.
-        Shape1.Location = Location
-        Shape2.Location = Form2.Location
-        Shape1.Size = Size
-        Shape2.Size = Form2.Size
+        ' Bounds are captured once at Load and Cursor_Clip_Routine reuses Dialog_Bounds, so a
+        ' moved dialog keeps the old rectangle.
+        Dialog_Bounds.Location = Location
+        Makeup_Screen_Bounds.Location = Form2.Location
+        Dialog_Bounds.Size = Size
+        Makeup_Screen_Bounds.Size = Form2.Size
 
-        ' Shape3's Location is never set, so it spans from the screen origin at intX by intY;
-        ' assigning it widens the clip that Shape1 set.
-        Shape3.Size = New Size(intX, intY)
+        ' The Location of Screen_Bounds is never set, so it spans from the screen origin at intX
+        ' by intY; assigning it widens the clip that Dialog_Bounds set.
+        Screen_Bounds.Size = New Size(intX, intY)
 
-        Cursor.Clip = Shape1
+        Cursor.Clip = Dialog_Bounds
 
     End Sub
 
@@ -61,14 +61,14 @@ Public Class Makeup_Startup
 
         ' The dialog fades and hides before the clip is widened and the timer starts.
         Makeup_Fade()
-        Cursor.Clip = Shape3
+        Cursor.Clip = Screen_Bounds
         Form2.Makeup_Timer_Start()
 
     End Sub
 
     Private Sub ReturnButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReturnButton.Click
 
-        Cursor.Clip = Shape3
+        Cursor.Clip = Screen_Bounds
         Me.Close()
         Form4.Show()
         Form2.Close()
@@ -167,7 +167,7 @@ Public Class Makeup_Startup
 
     Public Sub Cursor_Clip_Routine()
 
-        Cursor.Clip = Shape1
+        Cursor.Clip = Dialog_Bounds
 
     End Sub
 
