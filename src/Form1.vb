@@ -745,7 +745,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Volume_Control_Setup()
         ' The volume in place at start is kept so Volume_Control_Save can put it back on exit.
-        Dim Err As Integer = waveOutGetVolume(0, InitialVolume)  'Store the original system volume
+        waveOutGetVolume(0, InitialVolume)  'Store the original system volume
         Buzzer_Level = My.Settings.Buzzer_Setting
         Voice_Level = My.Settings.Voice_Setting
 
@@ -759,7 +759,7 @@ Partial Public Class Form1
     Private Sub Volume_Control_Save()
         ' This restores the volume read at start, so level changes made here do not outlast the
         ' program.
-        x = waveOutSetVolume(0, InitialVolume)  'Return the System Volume to the initial volume when program began
+        waveOutSetVolume(0, InitialVolume)  'Return the System Volume to the initial volume when program began
         My.Settings.Buzzer_Setting = Buzzer_Level
         My.Settings.Voice_Setting = Voice_Level
         My.Settings.Save()
@@ -767,7 +767,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Initialize_All_Buzzers()
-        x = waveOutSetVolume(0, 16777472)
+        waveOutSetVolume(0, 16777472)
         My.Computer.Audio.Play(My.Resources.BUZZER_2, AudioPlayMode.WaitToComplete)
     End Sub
     ''' <summary>

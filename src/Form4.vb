@@ -887,7 +887,7 @@ Public Class Form4
 
     Private Sub Initialize_All_Buzzers()
 
-        x = waveOutSetVolume(0, &H1000001)
+        waveOutSetVolume(0, &H1000001)
 
         ' WaitToComplete blocks until the sound has played, so loading waits for it.
         My.Computer.Audio.Play(My.Resources.BUZZER_2, AudioPlayMode.WaitToComplete)

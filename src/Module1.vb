@@ -80,7 +80,6 @@ Public Module Module1
     Public BuzzerVolume As Integer
     Public VoiceVolume As Integer
     Public InitialVolume As Integer
-    Public x As Integer
 
     ''' <summary>
     ''' The wave-out volume: the low word is the left channel, the high word the right.
@@ -101,7 +100,7 @@ Public Module Module1
             Volume = VoiceVolume
         End If
 
-        x = waveOutSetVolume(0, (Volume << 16) Or Volume)
+        waveOutSetVolume(0, (Volume << 16) Or Volume)
 
     End Sub
 
