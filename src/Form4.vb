@@ -1,10 +1,10 @@
 Public Class Form4
 
-    Dim Current_End As Short = "1"
+    Dim Current_End As Short = 1
     ''' <summary>
     ''' Counts lines, not ends; an odd value is the first line of an end.
     ''' </summary>
-    Dim Current_Endx2 As Short = "1"
+    Dim Current_Endx2 As Short = 1
     Dim Alternate_Ends_Flag As String
     ''' <summary>
     ''' False during the walk-up countdown, True during the shooting countdown.
