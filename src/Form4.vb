@@ -11,7 +11,7 @@ Public Class Form4
     ''' </summary>
     Dim PauseFlagShooting As Boolean = True
     Dim MsgBox_Exit As MsgBoxResult
-    Dim EscapeHandler As String
+    Dim MsgBox_Escape As MsgBoxResult
     Dim Line1_Line2_Break As String = "N"
     Dim Restart_Flag As Boolean = False
     Private DisplayedTime As DateTime
@@ -248,11 +248,11 @@ Public Class Form4
         End If
 
         ' Any answer but Yes leaves the line running, since No_Restart_Line does nothing.
-        Restart_Constant = MsgBox("Confirm Line Restart", _
+        MsgBox_Restart = MsgBox("Confirm Line Restart", _
                                           MsgBoxStyle.YesNo, _
                                           "Line Restart Warning")
 
-        If Restart_Constant = vbYes Then
+        If MsgBox_Restart = vbYes Then
             Call Yes_Restart_Line()
         Else
             Call No_Restart_Line()
@@ -808,12 +808,12 @@ Public Class Form4
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
 
-        EscapeHandler = MsgBox("Do you want to end the timer program?", _
+        MsgBox_Escape = MsgBox("Do you want to end the timer program?", _
                                           MsgBoxStyle.YesNo, _
                                           "Timer Terminate Warning")
 
         ' End stops the program at once, without raising closing events on the open forms.
-        If EscapeHandler = vbYes Then
+        If MsgBox_Escape = vbYes Then
             End
         End If
 

@@ -31,7 +31,7 @@ Public Module Module1
     Public SecondsLeftToShoot As Integer
     Public Number_of_Beeps As Integer
     Public Color_Time As Integer
-    Public Restart_Constant As MsgBoxResult
+    Public MsgBox_Restart As MsgBoxResult
 
     ''' <summary>
     ''' Line table of the timer screen: key text to the line designator that shoots.
