@@ -1,4 +1,4 @@
-''' <summary>The break screen (Form5): issue "Break timer".</summary>
+''' <summary>The break screen (Form5).</summary>
 Public Class BreakTimerTests
 
     <Fact>

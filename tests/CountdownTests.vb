@@ -1,4 +1,4 @@
-''' <summary>The starting-time countdown (Form3): issue "Starting-time countdown".</summary>
+''' <summary>The starting-time countdown (Form3).</summary>
 Public Class CountdownTests
 
     <Fact>

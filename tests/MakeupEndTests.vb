@@ -1,4 +1,4 @@
-''' <summary>The makeup end (Form2 with Makeup_Startup): issue "Makeup end".</summary>
+''' <summary>The makeup end (Form2 with Makeup_Startup).</summary>
 Public Class MakeupEndTests
 
     <Fact>

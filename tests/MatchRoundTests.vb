@@ -1,4 +1,4 @@
-''' <summary>The match timer (Match_Round): issue "Match round".</summary>
+''' <summary>The match timer (Match_Round).</summary>
 Public Class MatchRoundTests
 
     Private Shared Function Open(ByVal Arrows As String) As Low_Res_Timer11.Match_Round

@@ -1,4 +1,4 @@
-''' <summary>The setup menu (Form1): issue "Build and start the program; the setup menu works".</summary>
+''' <summary>The setup menu (Form1).</summary>
 Public Class SetupMenuTests
 
     Friend Shared Function Menu() As Low_Res_Timer11.Form1

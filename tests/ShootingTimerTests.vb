@@ -1,4 +1,4 @@
-''' <summary>The timer screen (Form4): issue "Shooting timer".</summary>
+''' <summary>The timer screen (Form4).</summary>
 Public Class ShootingTimerTests
 
     ''' <summary>Opens the timer screen from the setup menu after the given setup.</summary>

@@ -5,7 +5,7 @@
 Friend Module Ui
 
     Private ReadOnly Work As New BlockingCollection(Of Action)
-    Private ReadOnly Thread_ As Thread = Start_Thread()
+    Private ReadOnly Ui_Thread As Thread = Start_Thread()
     Private Answer_Timer As Windows.Forms.Timer
     Public Answered As New List(Of String)
 
